@@ -61,22 +61,33 @@ Public Module Dialoge
 End Module
 
 ''' <summary>
-''' Starts the main window as the program does, in a fresh working directory with no licence
-''' file, and goes on with the demo when the serial number dialog opens.
+''' A fresh working directory, so no licence file. It stays: Mono's file dialogs remember the
+''' last folder and hang when it is gone.
+''' </summary>
+Public MustInherit Class ImNeuenOrdner
+
+    Protected ReadOnly Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
+    Protected Sub New()
+        IO.Directory.CreateDirectory(Ordner)
+        Environment.CurrentDirectory = Ordner
+    End Sub
+
+End Class
+
+''' <summary>
+''' Starts the main window as the program does, with no licence file, and goes on with the demo
+''' when the serial number dialog opens.
 ''' </summary>
 Public MustInherit Class MitForm1
+    Inherits ImNeuenOrdner
     Implements IDisposable
 
     Protected ReadOnly Form As Form1
-    Protected ReadOnly Ordner As String
     Protected SerialDialogOffen As Boolean
     Private ReadOnly Bremse As Timer = Notbremse()
 
     Protected Sub New()
-        Ordner = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        IO.Directory.CreateDirectory(Ordner)
-        Environment.CurrentDirectory = Ordner
-
         Form = Global.XML_Viewer.My.MyProject.Forms.Form1
         Antworten("Produkt ID", Sub(f)
                                     SerialDialogOffen = True

@@ -1,12 +1,5 @@
 Public Class LicenseTests
-    Implements IDisposable
-
-    Private ReadOnly Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-
-    Public Sub New()
-        IO.Directory.CreateDirectory(Ordner)
-        Environment.CurrentDirectory = Ordner
-    End Sub
+    Inherits ImNeuenOrdner
 
     <Fact>
     Public Sub CheckRefusesWithoutFile()
@@ -38,11 +31,6 @@ Public Class LicenseTests
         Assert.True(abgelehnt)
         Assert.False(IO.File.Exists(Form1.FileSerialNo))
         dialog.Dispose()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Environment.CurrentDirectory = IO.Path.GetTempPath()
-        IO.Directory.Delete(Ordner, True)
     End Sub
 
 End Class
