@@ -120,6 +120,8 @@ Public Class Form1
         ds.Clear()
         DataGrid1.CaptionText = ""
         DataGrid1.DataSource = Nothing
+        ' No file is open now, so the export menu does nothing.
+        AktFileName = ""
 
     End Sub
 

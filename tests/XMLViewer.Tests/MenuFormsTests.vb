@@ -67,8 +67,9 @@ Public Class MenuFormsTests
     End Sub
 
     <Fact>
-    Public Sub ExportWithoutOpenFileOpensNothing()
-        Form1.AktFileName = ""
+    Public Sub ExportAfterCloseOpensNothing()
+        Oeffnen(Beispiel("daten.xml"))
+        Form.DateiSchliessenToolStripMenuItem.PerformClick()
         Dim geoeffnet As Boolean = False
         Using Antworten("XLS CSV Export", Sub(f)
                                               geoeffnet = True
