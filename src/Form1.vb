@@ -42,11 +42,6 @@ Public Class Form1
     Private Sub XMLDateiÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XMLDateiÖffnenToolStripMenuItem.Click
 
 
-        ' Reset drops the old tables and schema, so ReadXml infers a fresh structure. This runs
-        ' before the dialog, so cancelling also leaves the set empty.
-        ds.Clear()
-        ds.Reset()
-
         Dim oFileDI As New OpenFileDialog ' Dialog to choose File to open
         With oFileDI
             .Filter = "XML Dateien (*.xml)|*.xml|Alle Dateien (*.*)|*.*"
@@ -58,6 +53,11 @@ Public Class Form1
         Else
             Exit Sub
         End If
+
+        ' Reset drops the old tables and schema, so ReadXml infers a fresh structure. This runs
+        ' after the dialog, so cancelling keeps the loaded file.
+        ds.Clear()
+        ds.Reset()
 
         Try
             ' Opening and closing the stream once makes access errors surface in the Catch before
@@ -120,6 +120,7 @@ Public Class Form1
         ds.Clear()
         DataGrid1.CaptionText = ""
         DataGrid1.DataSource = Nothing
+        LabelZeilen.Text = "00"
         ' No file is open now, so the export menu does nothing.
         AktFileName = ""
 
@@ -160,6 +161,7 @@ Public Class Form1
         ' About Form öffnen
         With New XML_Viewer.Form2
             .ShowDialog()
+            .Dispose()
         End With
 
     End Sub
@@ -168,6 +170,7 @@ Public Class Form1
         ' raw XML content öffnen, man kann die encoding einstellen
         With New Form3Encoding
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
@@ -178,6 +181,7 @@ Public Class Form1
 
         With New XML_Viewer.Form_XLSExport
             .ShowDialog()
+            .Dispose()
         End With
 
 

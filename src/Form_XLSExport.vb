@@ -76,7 +76,7 @@ Public Class Form_XLSExport
             value = spalte.ToString
             ' Every field, including the last, is followed by the separator, so columns A and B
             ' with ";" give "A;B;".
-            inhalt = inhalt & value & trennzeichen
+            inhalt = inhalt & Feld(value, trennzeichen) & trennzeichen
         Next
         sw.WriteLine(inhalt)
 
@@ -84,13 +84,21 @@ Public Class Form_XLSExport
             inhalt = ""
             Dim Zeile As DataRow = mytable.Rows(i)
             For j = 0 To spaltenzahl - 1
-                inhalt = inhalt & Zeile(j) & trennzeichen
+                inhalt = inhalt & Feld(Zeile(j).ToString, trennzeichen) & trennzeichen
             Next
             sw.WriteLine(inhalt)
         Next
         sw.Close()
         MessageBox.Show("XLS CSV Datei gespeichert: " & vbNewLine & zielfile, "OK. Erledigt!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
+
+    ' A field holding the separator, a quote or a line break goes in quotes, its quotes doubled.
+    Private Function Feld(ByVal value As String, ByVal trennzeichen As String) As String
+        If value.Contains(trennzeichen) OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
+            Return """" & value.Replace("""", """""") & """"
+        End If
+        Return value
+    End Function
 
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click

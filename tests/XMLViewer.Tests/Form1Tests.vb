@@ -23,6 +23,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub OpenCancelledKeepsLoadedFile()
+        Form.DemoVersion = False
+        Dim pfad As String = Beispiel("daten.xml")
+        Oeffnen(pfad)
+        Antworten("XML Datei auswählen", Sub(f) CType(f.CancelButton, Button).PerformClick())
+        Form.XMLDateiÖffnenToolStripMenuItem.PerformClick()
+
+        Assert.Equal(3, Form1.ds.Tables(0).Rows.Count)
+        Assert.Same(Form1.ds.Tables(0), Form.DataGrid1.DataSource)
+        Assert.Equal(pfad, Form1.AktFileName)
+    End Sub
+
+    <Fact>
     Public Sub OpenMalformedShowsErrorAndEmptiesFileName()
         Dim pfad As String = IO.Path.Combine(Ordner, "kaputt.xml")
         IO.File.WriteAllText(pfad, "<Daten><Zeile>")

@@ -33,11 +33,13 @@ Public Class MenuFormsTests
     Public Sub ExportWritesHeaderAndRowsWithSeparator()
         Oeffnen(Beispiel("daten.xml"))
         Form.DemoVersion = False
+        ' As typed into the grid: a separator and quotes inside a field.
+        Form1.ds.Tables(0).Rows(1)("A") = "3;""x"""
         Dim ziel As String = IO.Path.Combine(Ordner, "daten.csv")
         Antworten("OK. Erledigt!", Knopf("OK"))
         Exportieren(ziel)
 
-        Assert.Equal(New String() {"A;B;", "1;2;", "3;4;", "5;6;"}, IO.File.ReadAllLines(ziel))
+        Assert.Equal(New String() {"A;B;", "1;2;", """3;""""x"""""";4;", "5;6;"}, IO.File.ReadAllLines(ziel))
     End Sub
 
     <Fact>
