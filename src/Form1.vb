@@ -45,7 +45,7 @@ Public Class Form1
         Dim oFileDI As New OpenFileDialog ' Dialog to choose File to open
         With oFileDI
             .Filter = "XML Dateien (*.xml)|*.xml|Alle Dateien (*.*)|*.*"
-            .InitialDirectory = Environment.CurrentDirectory.ToString
+            .InitialDirectory = Environment.CurrentDirectory
             .Title = "XML Datei auswählen"
         End With
 
@@ -63,7 +63,7 @@ Public Class Form1
             ' Opening and closing the stream once makes access errors surface in the Catch before
             ' ReadXml runs.
             oFileDI.OpenFile().Close()  ' Datei öffnen
-            Me.AktFileName = oFileDI.FileName  ' to show all data in one datagrid!
+            AktFileName = oFileDI.FileName  ' to show all data in one datagrid!
 
             ds.ReadXml(AktFileName)
 
