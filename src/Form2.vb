@@ -18,8 +18,7 @@ Public Class Form2
         If Form1.DemoVersion = True Then
             ' The marker is appended to Form1's version label, so "1.2.0" shows as "1.2.0 DEMO
             ' Version".
-            Dim v As String = Form1.LabelVersion.Text + " DEMO Version"
-            TBVersion.Text = v
+            TBVersion.Text = Form1.LabelVersion.Text + " DEMO Version"
         Else
             TBVersion.Text = Form1.LabelVersion.Text
         End If
