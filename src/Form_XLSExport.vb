@@ -43,7 +43,7 @@ Public Class Form_XLSExport
         ElseIf Me.RadioButtonSemikolon.Checked Then
             trennzeichen = ";"
         ElseIf Me.RadioButtonTab.Checked Then
-            trennzeichen = Chr(9)
+            trennzeichen = vbTab
         End If
 
         Dim mytable As DataTable
@@ -109,8 +109,7 @@ Public Class Form_XLSExport
             ' Added only when the typed name has no extension.
             .DefaultExt = "xls"
         End With
-        Dim resultx As DialogResult = sd.ShowDialog
-        If resultx = Windows.Forms.DialogResult.OK Then Me.TBFile.Text = sd.FileName
+        If sd.ShowDialog = Windows.Forms.DialogResult.OK Then Me.TBFile.Text = sd.FileName
     End Sub
 
 End Class
